@@ -589,12 +589,13 @@ Partial Class MainForm
         '
         Me.TwitterForumUrlTextBox.Anchor = CType(((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.TwitterForumUrlTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", My.MySettings.Default, "TwitterForumUrlSetting", True, System.Windows.Forms.DataSourceUpdateMode.Never))
         Me.TwitterForumUrlTextBox.Location = New System.Drawing.Point(582, 7)
         Me.TwitterForumUrlTextBox.Name = "TwitterForumUrlTextBox"
         Me.TwitterForumUrlTextBox.ReadOnly = True
         Me.TwitterForumUrlTextBox.Size = New System.Drawing.Size(0, 21)
         Me.TwitterForumUrlTextBox.TabIndex = 3
-        Me.TwitterForumUrlTextBox.Text = "https://twitter.com/"
+        Me.TwitterForumUrlTextBox.Text = My.MySettings.Default.TwitterForumUrlSetting
         '
         'ShapeContainer1
         '

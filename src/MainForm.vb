@@ -146,6 +146,13 @@ Public Class MainForm
 
         ' The request runs on a background thread, and its outcome returns through the PostData
         ' and notifier events.
+        PostTweet(tweet)
+    End Sub
+    ''' <summary>
+    ''' Starts the post apart from TweetButton_Click, whose On Error Resume Next may not share a
+    ''' method with a lambda that captures its local.
+    ''' </summary>
+    Private Sub PostTweet(ByVal tweet As String)
         InitiateThread(Sub()
                            m_postData.AttemptTweet(tweet)
                        End Sub)
