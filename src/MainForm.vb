@@ -269,17 +269,17 @@ Public Class MainForm
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim rndNext As New Random
         If ComboBox2.Text = "Randomly" Then
-            ' Next(x) returns 0 through x - 1, e.g. 0, 1 or 2 for three loaded lines.
-            nextvalue = rndNext.Next(x)
+            ' Next(1, x + 1) returns 1 through x, e.g. 1, 2 or 3 for three loaded lines.
+            nextvalue = rndNext.Next(1, x + 1)
             TweetMessageRichText1.Text = TweetList(nextvalue)
         Else
-            ' The index advances before the read and is reset only after it passes x; with x = 3
-            ' the indices read run 2, 3, 4, then wrap to 0, so the next read is 1.
+            ' The index advances and wraps to 1 once it passes x, before the read; with x = 3 the
+            ' indices read run 2, 3, 1, 2, 3.
             nextvalue = nextvalue + 1
-            TweetMessageRichText1.Text = TweetList(nextvalue)
             If nextvalue > x Then
-                nextvalue = 0
+                nextvalue = 1
             End If
+            TweetMessageRichText1.Text = TweetList(nextvalue)
         End If
         GetFormValuesButton.PerformClick()
 
@@ -342,7 +342,7 @@ Public Class MainForm
             Loop
         End If
         If ComboBox2.Text = "Randomly" Then
-            nextvalue = rnd.Next(x)
+            nextvalue = rnd.Next(1, x + 1)
         Else
             nextvalue = 1
         End If
@@ -366,9 +366,9 @@ Public Class MainForm
             txtInterval.Text = ""
             Exit Sub
         End If
-        ' The stop count is refused only when it is both zero or less and not numeric, so "abc" is
-        ' refused while "0" is accepted.
-        If Val(txtStop.Text) <= 0 AndAlso Not IsNumeric(txtStop.Text) Then
+        ' The stop count is refused when it is zero or less or not numeric, so "abc" and "0" are
+        ' both refused.
+        If Val(txtStop.Text) <= 0 OrElse Not IsNumeric(txtStop.Text) Then
             MessageBox.Show("Valid numbers only please.")
             txtStop.Text = ""
             Exit Sub
