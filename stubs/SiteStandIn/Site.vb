@@ -60,7 +60,8 @@ Public Class Site
                 If parts.Length = 2 Then fields(WebUtility.UrlDecode(parts(0))) = WebUtility.UrlDecode(parts(1))
             Next
         End Using
-        Dim token As String = If(fields.ContainsKey("authenticity_token"), fields("authenticity_token"), "")
+        Dim field As Func(Of String, String) = Function(name) If(fields.ContainsKey(name), fields(name), "")
+        Dim token As String = field("authenticity_token")
         Dim cookie As Cookie = request.Cookies("session")
         Dim session As String = If(cookie IsNot Nothing AndAlso m_sessions.ContainsKey(cookie.Value), cookie.Value, Nothing)
         Dim status As Integer = 200
@@ -75,14 +76,14 @@ Public Class Site
                 If Not m_freshTokens.Remove(token) Then
                     status = 403
                     body = "Refused: the authenticity token is missing or stale."
-                ElseIf Not (fields.ContainsKey("username") AndAlso fields("username") = m_username AndAlso fields.ContainsKey("password") AndAlso fields("password") = m_password) Then
+                ElseIf field("username") <> m_username OrElse field("password") <> m_password Then
                     status = 403
                     body = "Refused: wrong username or password."
                 Else
                     session = Guid.NewGuid().ToString("N")
                     m_sessions(session) = token
                     Dim sessionCookie As New Cookie("session", session, "/")
-                    If fields.ContainsKey("remember_me") AndAlso fields("remember_me") = "1" Then sessionCookie.Expires = Date.Now.AddDays(14)
+                    If field("remember_me") = "1" Then sessionCookie.Expires = Date.Now.AddDays(14)
                     context.Response.SetCookie(sessionCookie)
                     body = "Signed in as " & m_username & "." & PostList()
                 End If
