@@ -58,8 +58,10 @@ Public Class MainForm
         End If
         If Not m_postData.IsLoggedIn Then
             Display("Attempting to login.")
+            ' The account is read here on the UI thread, and the login thread uses only these copies.
+            Dim username As String = UsernameTextBox.Text, password As String = PasswordTextBox.Text, rememberMe As Boolean = RememberMeCheckBox.Checked
             InitiateThread(Sub()
-                               m_postData.AttemptLogin(UsernameTextBox.Text, PasswordTextBox.Text, RememberMeCheckBox.Checked)
+                               m_postData.AttemptLogin(username, password, rememberMe)
                            End Sub)
 
         End If
@@ -77,8 +79,8 @@ Public Class MainForm
     ''' </summary>
     Private m_returnedPageSource As String
     ''' <summary>
-    ''' The logout request runs in the background, but the controls are unlocked and the counter
-    ''' reset straight away, without waiting for its result.
+    ''' The logout request runs in the background, but the schedule's timers are stopped, the
+    ''' controls unlocked and the counter reset straight away, without waiting for its result.
     ''' </summary>
     Private Sub LogoutButton_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LogoutButton.Click
         If m_postData IsNot Nothing Then
@@ -88,6 +90,9 @@ Public Class MainForm
                                    m_postData.AttemptLogout()
                                End Sub)
             End If
+            Timer0.Enabled = False
+            Timer1.Enabled = False
+            Timer2.Enabled = False
             UsernameTextBox.Enabled = True
             PasswordTextBox.Enabled = True
             cmdOpen.Enabled = True
@@ -185,7 +190,14 @@ Public Class MainForm
         Dim workerThread As Thread = New Thread(ThreadStart)
         workerThread.IsBackground = True
         workerThread.Start()
+        m_workerThreads.RemoveAll(Function(finished) Not finished.IsAlive)
+        m_workerThreads.Add(workerThread)
     End Sub
+    ''' <summary>
+    ''' Worker threads still running when the last one started, which Timer2_Tick waits for before
+    ''' it ends the application.
+    ''' </summary>
+    Private m_workerThreads As New List(Of Thread)
     Private Sub AuthenticityToken(ByVal sender As Object, ByVal e As EventArgs) Handles m_postData.AuthenticityToken
         ' The value is copied into a local before Invoke, so the UI-thread delegate reads only
         ' that captured string.
@@ -295,8 +307,8 @@ Public Class MainForm
 
     ''' <summary>
     ''' A one-shot post. With a stop count of 3, the first post counts 1 (counted in
-    ''' cmdTweet_Click), then Timer2 reaches 2 and then 3, which starts the logout and then End
-    ''' terminates the whole application.
+    ''' cmdTweet_Click), then Timer2 reaches 2 and then 3, which starts the logout and, once that
+    ''' logout and the last post have finished, End terminates the whole application.
     ''' </summary>
     Private Sub Timer2_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer2.Tick
 
@@ -304,6 +316,10 @@ Public Class MainForm
         TweetCount = TweetCount + 1
         If TweetCount >= (Val(txtStop.Text)) Then
             LogoutButton.PerformClick()
+            ' Messages are pumped while waiting, as the threads report back through Invoke.
+            Do While m_workerThreads.Exists(Function(running) running.IsAlive)
+                Application.DoEvents()
+            Loop
             End
         End If
         Label15.Text = TweetCount & " tweets have been posted."
@@ -340,6 +356,7 @@ Public Class MainForm
                 ' The CR LF appended here becomes part of the posted text, ahead of the timestamp.
                 TweetList(x) = myItem + Chr(13) + Chr(10)
             Loop
+            sr.Close()
         End If
         If ComboBox2.Text = "Randomly" Then
             nextvalue = rnd.Next(1, x + 1)
@@ -355,7 +372,9 @@ Public Class MainForm
     ''' </summary>
     Private Sub cmdTweet_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdTweet.Click
 
-        If txtInterval.Text = "" Then
+        ' Timer1 holds at most 2,147,483,647 ms, so an interval longer than that, such as 25 Days, is
+        ' refused here rather than overflowing in Timer0_Tick.
+        If txtInterval.Text = "" OrElse Val(txtInterval.Text) * 60000 * If(ComboBox1.Text = "Days", 1440, If(ComboBox1.Text = "Hours", 60, 1)) > Integer.MaxValue Then
             MessageBox.Show("Please enter a valid number.")
             txtInterval.Text = ""
             Exit Sub

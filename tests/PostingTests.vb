@@ -1,3 +1,5 @@
+Imports System.Reflection
+
 ''' <summary>
 ''' Begin Tweeting, the first post and Logout and Stop Tweeting, against the site's stand-in.
 ''' </summary>
@@ -49,6 +51,8 @@ Public Class PostingTests
             Assert.True(Find(Of Button)(form, "cmdTweet").Enabled)
             Assert.True(Find(Of TextBox)(form, "PasswordTextBox").Enabled)
             Assert.False(Find(Of Button)(form, "LogoutButton").Enabled)
+            ' The interval timer, armed by the first post, must not sign in and post again.
+            Assert.False(CType(GetType(MainForm).GetProperty("Timer1", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(form), Windows.Forms.Timer).Enabled)
         End Using
     End Sub
 End Class

@@ -37,18 +37,27 @@ Public Class SchedulingTests
     End Sub
 
     <Fact>
-    Public Sub StopCountMustBeAPositiveNumber()
+    Public Sub StopCountMustBeAPositiveNumberAndTheIntervalFitTimer1()
         Using form As MainForm = Open()
             EnterAccount(form, "secret")
             Find(Of Button)(form, "GetFormValuesButton").Enabled = False
+            Dim interval As TextBox = Find(Of TextBox)(form, "txtInterval")
             Dim stopCount As TextBox = Find(Of TextBox)(form, "txtStop")
             For Each refused As String In {"0", "abc"}
-                Find(Of TextBox)(form, "txtInterval").Text = "1"
+                interval.Text = "1"
                 stopCount.Text = refused
                 ClickAndAnswer(form, "cmdTweet", Sub(box) box.Close())
                 Assert.Equal("", stopCount.Text)
                 Assert.True(Find(Of Button)(form, "cmdTweet").Enabled)
             Next
+
+            ' 25 days is more milliseconds than an Integer holds.
+            Find(Of ComboBox)(form, "ComboBox1").Text = "Days"
+            interval.Text = "25"
+            stopCount.Text = "3"
+            ClickAndAnswer(form, "cmdTweet", Sub(box) box.Close())
+            Assert.Equal("", interval.Text)
+            Assert.True(Find(Of Button)(form, "cmdTweet").Enabled)
         End Using
     End Sub
 End Class
