@@ -595,7 +595,7 @@ Partial Class MainForm
         Me.TwitterForumUrlTextBox.ReadOnly = True
         Me.TwitterForumUrlTextBox.Size = New System.Drawing.Size(0, 21)
         Me.TwitterForumUrlTextBox.TabIndex = 3
-        Me.TwitterForumUrlTextBox.Text = My.MySettings.Default.TwitterForumUrlSetting
+        Me.TwitterForumUrlTextBox.Text = "https://twitter.com/"
         '
         'ShapeContainer1
         '
