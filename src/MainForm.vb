@@ -201,7 +201,7 @@ Public Class MainForm
     Private Sub AuthenticityToken(ByVal sender As Object, ByVal e As EventArgs) Handles m_postData.AuthenticityToken
         ' The value is copied into a local before Invoke, so the UI-thread delegate reads only
         ' that captured string.
-        Dim AuthenticityTokenValue As String = DirectCast(e, AuthenticityTokenEventArghs).AuthenticityTokenValue
+        Dim AuthenticityTokenValue As String = DirectCast(e, AuthenticityTokenEventArgs).AuthenticityTokenValue
         AuthenticityTokenTextBox.Invoke(DirectCast(Sub()
                                                        AuthenticityTokenTextBox.Text = AuthenticityTokenValue
                                                    End Sub, MethodInvoker))
@@ -215,7 +215,7 @@ Public Class MainForm
             PageSourceRichTextBox.Invoke(New Action(Of Object, EventArgs)(AddressOf ReturnedPageSource), sender, e)
             Return
         End If
-        Dim ReturnedPageSourceValue As String = DirectCast(e, ReturnedPageSourceEventArghs).ReturnedPageSourceValue
+        Dim ReturnedPageSourceValue As String = DirectCast(e, ReturnedPageSourceEventArgs).ReturnedPageSourceValue
         PageSourceRichTextBox.Text = ReturnedPageSourceValue
         m_returnedPageSource = ReturnedPageSourceValue
         ' Rendering is deferred through the timer only while Show Page is checked; otherwise the
@@ -229,7 +229,7 @@ Public Class MainForm
     ''' Notifier messages go through the same status display used everywhere else.
     ''' </summary>
     Private Sub Notifier(ByVal sender As Object, ByVal e As EventArgs) Handles m_notifierHandler.Notifies
-        Display(DirectCast(e, NotifierEventArghs).NotifierValue)
+        Display(DirectCast(e, NotifierEventArgs).NotifierValue)
     End Sub
 
     ''' <summary>

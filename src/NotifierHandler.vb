@@ -5,6 +5,6 @@ Public Class NotifierHandler
     Public Event Notifies(ByVal sender As Object, ByVal e As EventArgs)
 
     Public Sub Notify(ByVal message As String)
-        RaiseEvent Notifies(Me, New NotifierEventArghs(message))
+        RaiseEvent Notifies(Me, New NotifierEventArgs(message))
     End Sub
 End Class

@@ -45,7 +45,7 @@ Public Class PostData
         Try
             Dim loginPage As String = Send(LoginHref, Nothing)
             m_authenticityToken = Regex.Match(loginPage, "name=""authenticity_token"" value=""([^""]*)""").Groups(1).Value
-            RaiseEvent AuthenticityToken(Me, New AuthenticityTokenEventArghs(m_authenticityToken))
+            RaiseEvent AuthenticityToken(Me, New AuthenticityTokenEventArgs(m_authenticityToken))
             Send(LoginHref, "username=" & Uri.EscapeDataString(username) & "&password=" & Uri.EscapeDataString(password) &
                  "&remember_me=" & If(rememberMe, "1", "0"), m_isLoggedIn)
             m_notifierHandler.Notify(If(m_isLoggedIn, "Logged in.", "Login refused."))
@@ -106,7 +106,7 @@ Public Class PostData
             accepted = response.StatusCode = HttpStatusCode.OK
             response.Close()
         End SyncLock
-        RaiseEvent ReturnedPageSource(Me, New ReturnedPageSourceEventArghs(page))
+        RaiseEvent ReturnedPageSource(Me, New ReturnedPageSourceEventArgs(page))
         Return page
     End Function
 End Class

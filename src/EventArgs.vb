@@ -1,7 +1,7 @@
 ''' <summary>
 ''' Carries the authenticity token read from the login page to MainForm.AuthenticityToken.
 ''' </summary>
-Public Class AuthenticityTokenEventArghs
+Public Class AuthenticityTokenEventArgs
     Inherits EventArgs
 
     Public ReadOnly Property AuthenticityTokenValue As String
@@ -14,7 +14,7 @@ End Class
 ''' <summary>
 ''' Carries the source of a page that the site returned to MainForm.ReturnedPageSource.
 ''' </summary>
-Public Class ReturnedPageSourceEventArghs
+Public Class ReturnedPageSourceEventArgs
     Inherits EventArgs
 
     Public ReadOnly Property ReturnedPageSourceValue As String
@@ -27,7 +27,7 @@ End Class
 ''' <summary>
 ''' Carries a status message to MainForm.Notifier.
 ''' </summary>
-Public Class NotifierEventArghs
+Public Class NotifierEventArgs
     Inherits EventArgs
 
     Public ReadOnly Property NotifierValue As String
