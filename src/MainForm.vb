@@ -141,11 +141,9 @@ Public Class MainForm
 
         Display("Attempting to tweet.")
         Dim tweet As String = String.Concat(TweetMessageRichText1.Text, " ", PostTimeStamp)
-        Dim lengthofresponse As Integer
-        lengthofresponse = Len(tweet)
         ' Example: a 138-character line plus CR LF, space and four-digit stamp is 145 characters,
         ' and cutting it to 140 keeps only the line and the CR LF.
-        If lengthofresponse > 140 Then
+        If Len(tweet) > 140 Then
             tweet = Mid(tweet, 1, 140)
         End If
 
@@ -333,7 +331,7 @@ Public Class MainForm
     ''' still chosen from whatever was loaded before.
     ''' </summary>
     Private Sub cmdOpen_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdOpen.Click
-        Dim rnd As New Random, myItem As String
+        Dim rnd As New Random
         If UsernameTextBox.Text = "" Or PasswordTextBox.Text = "" Then
             MessageBox.Show("Please enter a Username and Password.")
             Exit Sub
@@ -352,9 +350,8 @@ Public Class MainForm
             ' Peek returns -1 at end of stream, so every line, blank ones included, takes a slot.
             Do While sr.Peek <> -1
                 x = x + 1
-                myItem = sr.ReadLine
                 ' The CR LF appended here becomes part of the posted text, ahead of the timestamp.
-                TweetList(x) = myItem + Chr(13) + Chr(10)
+                TweetList(x) = sr.ReadLine + vbCrLf
             Loop
             sr.Close()
         End If
@@ -414,8 +411,7 @@ Public Class MainForm
     End Sub
 
     Private Sub PictureBox1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.Click
-        Dim myAddress As String = "http://www.newsportal.example/"
-        Process.Start(myAddress)
+        Process.Start("http://www.newsportal.example/")
     End Sub
 
     ''' <summary>
@@ -449,7 +445,6 @@ Public Class MainForm
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Dim myAddress As String = "https://www.paypal.com/cgi-bin/webscr?cmd=_xclick&business=donations%40vendor%2eexample&amount=&no_shipping=2&no_note=1&tax=0&currency_code=USD&bn=PP%2dDonationsBF&charset=UTF%2d8"
-        Process.Start(myAddress)
+        Process.Start("https://www.paypal.com/cgi-bin/webscr?cmd=_xclick&business=donations%40vendor%2eexample&amount=&no_shipping=2&no_note=1&tax=0&currency_code=USD&bn=PP%2dDonationsBF&charset=UTF%2d8")
     End Sub
 End Class
